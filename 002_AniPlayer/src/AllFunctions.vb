@@ -1,0 +1,136 @@
+Imports System.IO
+
+Public Module AllFunctions
+
+#Region "Convert HTML Functions"
+
+    Public Function ConvertHTML(ByVal strNewString As String) As String
+        strNewString = Path.GetFileNameWithoutExtension(MainForm.WMP.URL)
+        strNewString = strNewString.ToString.Replace("%20", " ")
+        strNewString = strNewString.ToString.Replace("%21", "!") '!
+        strNewString = strNewString.ToString.Replace("%23", "#") '#
+        strNewString = strNewString.ToString.Replace("%24", "$") '$
+        strNewString = strNewString.ToString.Replace("%25", "%") '%
+        strNewString = strNewString.ToString.Replace("%26", "&") '&
+        strNewString = strNewString.ToString.Replace("%27", "'")
+        strNewString = strNewString.ToString.Replace("%28", "(")
+        strNewString = strNewString.ToString.Replace("%29", ")")
+        strNewString = strNewString.ToString.Replace("%2A", "*")
+        strNewString = strNewString.ToString.Replace("%2B", "+") '+
+        strNewString = strNewString.ToString.Replace("%2C", ",")
+        strNewString = strNewString.ToString.Replace("%2E", ".")
+        strNewString = strNewString.ToString.Replace("%2F", "/")
+        strNewString = strNewString.ToString.Replace("%3A", ":")
+        strNewString = strNewString.ToString.Replace("%3B", ";")
+        strNewString = strNewString.ToString.Replace("%3C", "<")
+        strNewString = strNewString.ToString.Replace("%3D", "=")
+        strNewString = strNewString.ToString.Replace("%3E", ">")
+        strNewString = strNewString.ToString.Replace("%3F", "?")
+        strNewString = strNewString.ToString.Replace("%40", "@")
+        strNewString = strNewString.ToString.Replace("%5B", "[")
+        strNewString = strNewString.ToString.Replace("%5C", "\")
+        strNewString = strNewString.ToString.Replace("%5D", "]")
+        strNewString = strNewString.ToString.Replace("%5E", "^")
+        strNewString = strNewString.ToString.Replace("%5F", "_")
+        strNewString = strNewString.ToString.Replace("%60", "`")
+        strNewString = strNewString.ToString.Replace("%7B", "{")
+        strNewString = strNewString.ToString.Replace("%7C", "|")
+        strNewString = strNewString.ToString.Replace("%7D", "}")
+        strNewString = strNewString.ToString.Replace("%7E", "~")
+        ' Runs after the %5F decode, so an encoded underscore also becomes a space.
+        strNewString = strNewString.ToString.Replace("_", " ")
+        ' Dots become spaces only when the address is an existing file; a web address keeps its
+        ' dots.
+        If IO.File.Exists(MainForm.WMP.URL) Then
+            strNewString = strNewString.ToString.Replace(".", " ")
+        End If
+
+        ' Trims trailing spaces. An empty string ends the loop at once.
+        Do Until Not strNewString.EndsWith(" ")
+            strNewString = strNewString.Remove(strNewString.Length - 1, 1)
+        Loop
+
+        Return strNewString
+    End Function
+
+
+#End Region
+
+#Region "Info Dialog Functions"
+
+    ''' <summary>
+    ''' Units step by 1024. For example, 1536 bytes with RoundTo 1 gives "1.5 kB". Errors come back
+    ''' as the exception text rather than being thrown, so callers always get a string.
+    ''' </summary>
+    Public Function GetFileSize(ByVal FilePath As String, ByVal RoundTo As Integer) As String
+        Try
+            Dim FileInfoData As FileInfo = My.Computer.FileSystem.GetFileInfo(FilePath)
+            If FileInfoData.Length < 1024 Then
+                Return (FileInfoData.Length & " B")
+            ElseIf FileInfoData.Length >= 1024 And FileInfoData.Length < 1048576 Then
+                Dim FileSizeKB As Decimal
+                ' Math.Round throws for RoundTo outside 0 to 15, and the Catch returns that as
+                ' text.
+                FileSizeKB = Math.Round(FileInfoData.Length / 1024, RoundTo)
+                Return (FileSizeKB & " kB")
+            ElseIf FileInfoData.Length >= 1048576 And FileInfoData.Length < 1073741824 Then
+                Dim FileSizeMB As Decimal
+                FileSizeMB = Math.Round(FileInfoData.Length / 1048576, RoundTo)
+                Return (FileSizeMB & " MB")
+            ElseIf FileInfoData.Length >= 1073741824 And FileInfoData.Length < 1099511627776 Then
+                Dim FileSizeGB As Decimal
+                FileSizeGB = Math.Round(FileInfoData.Length / 1073741824, RoundTo)
+                Return (FileSizeGB & " GB")
+            ElseIf FileInfoData.Length >= 1099511627776 And FileInfoData.Length < 1125899906842624 Then
+                Dim FileSizeTB As Decimal
+                FileSizeTB = Math.Round(FileInfoData.Length / 1099511627776, RoundTo)
+                Return (FileSizeTB & " TB")
+            Else
+                ' Reached for sizes of 1024 TB and above.
+                Return ("Error")
+            End If
+        Catch ex As Exception
+            Return (ex.ToString)
+        End Try
+    End Function
+
+    Public Function GetFileLocation(ByVal FilePath As String) As String
+        Dim ResultString As String
+        If File.Exists(FilePath) Then
+            ' VB strings have no escapes, so this matches a literal double backslash, as in a UNC
+            ' share path.
+            If FilePath.Contains("\\") Then
+                ResultString = "On Network Computer"
+            Else
+                ResultString = "In This Computer"
+            End If
+        ElseIf FilePath.Contains("://") Then
+            ResultString = "Internet"
+        Else
+            ResultString = "Location Unknown"
+        End If
+        Return ResultString
+    End Function
+
+
+#End Region
+
+    ''' <summary>
+    ''' "00:05" keeps one zero, giving "0:05". "05:12" gives "5:12". "0:30" loses both the zero and
+    ''' the colon, giving "30".
+    ''' </summary>
+    Public Function RemoveZero(ByVal StringToUse As String) As String
+        If Not StringToUse.StartsWith("00") Then
+            Do While StringToUse.StartsWith("0")
+                StringToUse = StringToUse.Remove(0, 1)
+            Loop
+            Do While StringToUse.StartsWith(":")
+                StringToUse = StringToUse.Remove(0, 1)
+            Loop
+        ElseIf StringToUse.StartsWith("00") Then
+            StringToUse = StringToUse.Remove(0, 1)
+        End If
+        Return StringToUse
+    End Function
+
+End Module
