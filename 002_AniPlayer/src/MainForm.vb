@@ -1,0 +1,280 @@
+Public Class MainForm
+
+#Region "Open, Save and New Player"
+
+    ''' <summary>Plays the media at FilePath, enables what needs media, shows its title and lists its folder.</summary>
+    Friend Sub OpenMedia(ByVal FilePath As String)
+        WMP.URL = FilePath
+        For Each Item As ToolStripItem In New ToolStripItem() {SaveAsToolStripMenuItem, PlayNextEpisodeToolStripMenuItem, PlayPreviousEpisodeToolStripMenuItem, FullScreenToolStripMenuItem, FitAniPlayerToVideoToolStripMenuItem, ShowSmartPlaylistToolStripMenuItem, ShowMoviePropertiesToolStripMenuItem, PlayToolStripMenuItem, StopToolStripMenuItem, FastForwardToolStripMenuItem, FastReverseToolStripMenuItem, ReplayFileToolStripMenuItem, JumpToToolStripMenuItem, TurnRepeatOnToolStripMenuItem, IgnoreFileTypeToolStripMenuItem, IgnoreFileTypeToolStripMenuItem1, SelectCurrentFileToolStripMenuItem1}
+            Item.Enabled = True
+        Next
+        SmartPlaylistButton.Enabled = True
+        ShowTitle()
+        ListFolder()
+        ShowStatus("Opening " & WMP.currentMedia.name)
+        DurationTimer.Start()
+    End Sub
+
+    Private Sub OpenFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileToolStripMenuItem.Click, OpenFileBox.Click
+        Using OFD As New OpenFileDialog
+            If OFD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then OpenMedia(OFD.FileName)
+        End Using
+    End Sub
+
+    Private Sub OpenURLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenURLToolStripMenuItem.Click
+        Dim Address As String = InputBox("Enter the address of the media:", "Open URL")
+        If Address <> "" Then OpenMedia(Address)
+    End Sub
+
+    Private Sub WMP_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WMP.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    Private Sub WMP_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WMP.DragDrop
+        OpenMedia(CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
+    End Sub
+
+    Private Sub NewPlayerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewPlayerToolStripMenuItem.Click
+        Process.Start(System.Reflection.Assembly.GetExecutingAssembly().Location)
+    End Sub
+
+    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
+        SFD.FileName = Path.GetFileName(WMP.URL)
+        If SFD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then SaveMedia(SFD.FileName)
+    End Sub
+
+    Friend Sub SaveMedia(ByVal Target As String)
+        My.Computer.FileSystem.CopyFile(WMP.URL, Target, True)
+    End Sub
+
+#End Region
+
+#Region "Playback"
+
+    Private Sub PlayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayToolStripMenuItem.Click, PlayButton.Click
+        If WMP.playState = WMPLib.WMPPlayState.wmppsPlaying Then
+            WMP.Ctlcontrols.pause()
+        Else
+            WMP.Ctlcontrols.play()
+        End If
+    End Sub
+
+    Private Sub StopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopToolStripMenuItem.Click, StopButton.Click
+        WMP.Ctlcontrols.stop()
+    End Sub
+
+    Private Sub FastForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FastForwardToolStripMenuItem.Click, ForwardButton.Click
+        WMP.Ctlcontrols.fastForward()
+    End Sub
+
+    Private Sub FastReverseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FastReverseToolStripMenuItem.Click, ReverseButton.Click
+        WMP.Ctlcontrols.fastReverse()
+    End Sub
+
+    Private Sub ReplayFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReplayFileToolStripMenuItem.Click
+        WMP.Ctlcontrols.currentPosition = 0
+        WMP.Ctlcontrols.play()
+    End Sub
+
+    Private Sub TurnRepeatOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TurnRepeatOnToolStripMenuItem.Click
+        WMP.settings.setMode("loop", TurnRepeatOnToolStripMenuItem.Checked)
+    End Sub
+
+    ''' <summary>The window's keys, whichever control has the focus.</summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        Select Case keyData
+            Case Keys.Space : PlayToolStripMenuItem.PerformClick()
+            Case Keys.Right : FastForwardToolStripMenuItem.PerformClick()
+            Case Keys.Left : FastReverseToolStripMenuItem.PerformClick()
+            Case Else : Return MyBase.ProcessCmdKey(msg, keyData)
+        End Select
+        Return True
+    End Function
+
+    Private Sub WMP_PlayStateChange(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent) Handles WMP.PlayStateChange
+        If e.newState = WMPLib.WMPPlayState.wmppsPlaying Then
+            PlayButton.Image = Gears.NormalPause.Image
+        Else
+            PlayButton.Image = Gears.NormalPlay.Image
+        End If
+        If e.newState = WMPLib.WMPPlayState.wmppsPaused Then ShowStatus("Paused")
+        If e.newState = WMPLib.WMPPlayState.wmppsStopped Then ShowStatus("Stopped")
+    End Sub
+
+    Friend Sub ShowStatus(ByVal Message As String)
+        StatusLabel.Text = Message
+        StatusLabel.Visible = True
+        StatusTimer.Stop()
+        StatusTimer.Start()
+    End Sub
+
+    Private Sub StatusTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTimer.Tick
+        StatusLabel.Visible = False
+        StatusTimer.Stop()
+    End Sub
+
+#End Region
+
+#Region "Time"
+
+    ''' <summary>Seconds as h:mm:ss, through RemoveZero.</summary>
+    Private Function FormatTime(ByVal Seconds As Double) As String
+        Return RemoveZero(TimeSpan.FromSeconds(Int(Seconds)).ToString("hh\:mm\:ss"))
+    End Function
+
+    Private Sub DurationTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DurationTimer.Tick
+        Dim Position As Double = WMP.Ctlcontrols.currentPosition
+        Dim Total As Double = WMP.currentMedia.duration
+        Duration.Text = FormatTime(Position)
+        TotalTimeLabel.Text = "-" & FormatTime(Math.Max(0, Total - Position)) & " / " & FormatTime(Total)
+        If Total > 0 Then SeekBar.Value = CInt(Math.Min(1000, Position / Total * 1000))
+    End Sub
+
+    Private Sub SeekBar_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SeekBar.MouseClick
+        If WMP.currentMedia IsNot Nothing Then WMP.Ctlcontrols.currentPosition = e.X / SeekBar.Width * WMP.currentMedia.duration
+    End Sub
+
+    Private Sub SeekBar_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SeekBar.MouseMove
+        If WMP.currentMedia Is Nothing Then Return
+        PreviewTimeLabel.Text = FormatTime(e.X / SeekBar.Width * WMP.currentMedia.duration)
+        PreviewTimeLabel.Left = Math.Max(0, SeekBar.Left + e.X - PreviewTimeLabel.Width \ 2)
+        PreviewTimeLabel.Visible = True
+        PreviewTimeLabelTimer.Stop()
+        PreviewTimeLabelTimer.Start()
+    End Sub
+
+    Private Sub PreviewTimeLabelTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewTimeLabelTimer.Tick
+        PreviewTimeLabelTimer.Stop()
+        If Not AlwaysShowTimePreviewToolStripMenuItem.Checked Then PreviewTimeLabel.Visible = False
+    End Sub
+
+    Private Sub JumpToToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JumpToToolStripMenuItem.Click
+        JumpTo(InputBox("Jump to (h:mm:ss):", "Jump To Specific Time", FormatTime(WMP.Ctlcontrols.currentPosition)))
+    End Sub
+
+    ''' <summary>Seeks to a time given as h:mm:ss; a time past the end, or not a time, changes nothing.</summary>
+    Friend Sub JumpTo(ByVal Answer As String)
+        Dim Time As TimeSpan
+        If TimeSpan.TryParseExact(Answer, "h\:mm\:ss", Nothing, Time) AndAlso Time.TotalSeconds <= WMP.currentMedia.duration Then
+            WMP.Ctlcontrols.currentPosition = Time.TotalSeconds
+        End If
+    End Sub
+
+#End Region
+
+#Region "SmartPlaylist"
+
+    Private Sub ShowSmartPlaylistToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowSmartPlaylistToolStripMenuItem.Click, SmartPlaylistButton.Click
+        SmartPlaylistPanel.Visible = Not SmartPlaylistPanel.Visible
+    End Sub
+
+    ''' <summary>Lists the current file's folder: files with its extension, or all with Show All Files.</summary>
+    Private Sub ListFolder()
+        If Not File.Exists(WMP.URL) Then Return
+        SmartPlaylist.Path = Path.GetDirectoryName(Path.GetFullPath(WMP.URL))
+        SmartPlaylist.Pattern = If(IgnoreFileTypeToolStripMenuItem.Checked, "*.*", "*" & Path.GetExtension(WMP.URL))
+        SelectCurrentFile()
+    End Sub
+
+    Private Sub SelectCurrentFile()
+        SmartPlaylist.SelectedIndex = SmartPlaylist.Items.IndexOf(Path.GetFileName(WMP.URL))
+        FileToolStripStatusLabel.Text = "File " & (SmartPlaylist.SelectedIndex + 1) & " of " & SmartPlaylist.Items.Count
+        FileNameLabel.Text = Path.GetFileName(WMP.URL)
+    End Sub
+
+    Private Sub IgnoreFileTypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IgnoreFileTypeToolStripMenuItem.Click, IgnoreFileTypeToolStripMenuItem1.Click
+        IgnoreFileTypeToolStripMenuItem.Checked = CType(sender, ToolStripMenuItem).Checked
+        IgnoreFileTypeToolStripMenuItem1.Checked = IgnoreFileTypeToolStripMenuItem.Checked
+        ListFolder()
+    End Sub
+
+    Private Sub SelectCurrentFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectCurrentFileToolStripMenuItem.Click, SelectCurrentFileToolStripMenuItem1.Click
+        SelectCurrentFile()
+    End Sub
+
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click, RefreshToolStripMenuItem1.Click
+        SmartPlaylist.Refresh()
+        SelectCurrentFile()
+    End Sub
+
+    Private Sub SmartPlaylist_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SmartPlaylist.DoubleClick
+        If SmartPlaylist.SelectedIndex >= 0 Then OpenMedia(Path.Combine(SmartPlaylist.Path, SmartPlaylist.SelectedItem))
+    End Sub
+
+    Private Sub ChangeFontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontToolStripMenuItem.Click
+        Using FD As New FontDialog With {.Font = SmartPlaylist.Font}
+            If FD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then SmartPlaylist.Font = FD.Font
+        End Using
+    End Sub
+
+    Private Sub ChangeSmartPlaylistSizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeSmartPlaylistSizeToolStripMenuItem.Click
+        ChangeSmartPlaylistSize(InputBox("SmartPlaylist's width:", "Change Size", SmartPlaylistPanel.Width))
+    End Sub
+
+    Friend Sub ChangeSmartPlaylistSize(ByVal Answer As String)
+        If IsNumeric(Answer) Then SmartPlaylistPanel.Width = CInt(Answer)
+    End Sub
+
+    ''' <summary>Plays the file Offset places away in SmartPlaylist; nothing past either end.</summary>
+    Private Sub PlayNeighbour(ByVal Offset As Integer)
+        Dim Index As Integer = SmartPlaylist.Items.IndexOf(Path.GetFileName(WMP.URL)) + Offset
+        If Index >= 0 AndAlso Index < SmartPlaylist.Items.Count Then OpenMedia(Path.Combine(SmartPlaylist.Path, SmartPlaylist.Items(Index)))
+    End Sub
+
+    Private Sub PlayNextEpisodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayNextEpisodeToolStripMenuItem.Click
+        PlayNeighbour(1)
+    End Sub
+
+    Private Sub PlayPreviousEpisodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayPreviousEpisodeToolStripMenuItem.Click
+        PlayNeighbour(-1)
+    End Sub
+
+#End Region
+
+#Region "Title, Properties and Volume"
+
+    ''' <summary>The media's title: decoded or raw, and only its last number where Show Track/Episode Number Only is checked.</summary>
+    Private Sub ShowTitle()
+        Dim Title As String = If(DecodeURLSyntaxToolStripMenuItem.Checked, ConvertHTML(WMP.URL), WMP.currentMedia.name)
+        Dim Numbers As MatchCollection = Regex.Matches(Title, "\d+")
+        If ShowTrackEpisodeNumberOnlyToolStripMenuItem.Checked AndAlso Numbers.Count > 0 Then Title = Numbers(Numbers.Count - 1).Value
+        EpisodeTitle.Text = Title
+    End Sub
+
+    Private Sub DecodeURLSyntaxToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecodeURLSyntaxToolStripMenuItem.Click, ShowTrackEpisodeNumberOnlyToolStripMenuItem.Click
+        If WMP.currentMedia IsNot Nothing Then ShowTitle()
+    End Sub
+
+    Friend Function MovieProperties() As String
+        Return "Name: " & WMP.currentMedia.name & vbCrLf & "Duration: " & FormatTime(WMP.currentMedia.duration) & vbCrLf & "Size: " & GetFileSize(WMP.URL, 2) & vbCrLf & "Location: " & GetFileLocation(WMP.URL)
+    End Function
+
+    Private Sub ShowMoviePropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowMoviePropertiesToolStripMenuItem.Click
+        MsgBox(MovieProperties(), MsgBoxStyle.Information, "Movie Properties")
+    End Sub
+
+    Private Sub VolumeBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeBar.ValueChanged
+        WMP.settings.volume = VolumeBar.Value
+        VolumeToolStripTextBox.Text = VolumeBar.Value
+        VolumeLabel.Text = VolumeBar.Value & "%"
+        VolumeLabel.Visible = True
+        VolumeLabelTimer.Stop()
+        VolumeLabelTimer.Start()
+    End Sub
+
+    Private Sub VolumeToolStripTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VolumeToolStripTextBox.KeyDown
+        If e.KeyCode <> Keys.Enter Then Return
+        If IsNumeric(VolumeToolStripTextBox.Text) AndAlso VolumeToolStripTextBox.Text >= 0 AndAlso VolumeToolStripTextBox.Text <= 100 Then
+            VolumeBar.Value = CInt(VolumeToolStripTextBox.Text)
+        End If
+        VolumeToolStripTextBox.Text = VolumeBar.Value
+    End Sub
+
+    Private Sub VolumeLabelTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeLabelTimer.Tick
+        VolumeLabel.Visible = False
+        VolumeLabelTimer.Stop()
+    End Sub
+
+#End Region
+
+End Class

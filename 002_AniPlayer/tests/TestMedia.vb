@@ -1,0 +1,61 @@
+''' <summary>Small RIFF media files that the tests write, and calls into what a click, a key or a tick runs.</summary>
+Public Module TestMedia
+
+    Public Function NewFolder() As String
+        Dim Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(Folder)
+        Return Folder
+    End Function
+
+    Private Function Chunk(ByVal Id As String, ByVal Data As IEnumerable(Of Byte)) As Byte()
+        Dim Result As New List(Of Byte)(Encoding.ASCII.GetBytes(Id))
+        Result.AddRange(BitConverter.GetBytes(Data.Count()))
+        Result.AddRange(Data)
+        If Data.Count() Mod 2 = 1 Then Result.Add(0)
+        Return Result.ToArray()
+    End Function
+
+    Private Function Riff(ByVal FilePath As String, ByVal Type As String, ByVal ParamArray Chunks As Byte()()) As String
+        File.WriteAllBytes(FilePath, Chunk("RIFF", Encoding.ASCII.GetBytes(Type).Concat(Chunks.SelectMany(Function(C) C))))
+        Return FilePath
+    End Function
+
+    Private Function Info(ByVal Title As String, ByVal Artist As String) As Byte()
+        Return Chunk("LIST", Encoding.ASCII.GetBytes("INFO").Concat(Chunk("INAM", Encoding.UTF8.GetBytes(Title & vbNullChar))).Concat(Chunk("IART", Encoding.UTF8.GetBytes(Artist & vbNullChar))))
+    End Function
+
+    Private Function Numbers(ByVal ParamArray Values As Integer()) As Byte()
+        Return Values.SelectMany(Function(V) BitConverter.GetBytes(V)).ToArray()
+    End Function
+
+    ''' <summary>A silent WAVE file of 8000 bytes a second.</summary>
+    Public Function WriteWav(ByVal FilePath As String, ByVal Seconds As Integer, Optional ByVal Title As String = "Title", Optional ByVal Artist As String = "Artist") As String
+        Dim Format As Byte() = BitConverter.GetBytes(CShort(1)).Concat(BitConverter.GetBytes(CShort(1))).Concat(Numbers(8000, 8000)).Concat(BitConverter.GetBytes(CShort(1))).Concat(BitConverter.GetBytes(CShort(8))).ToArray()
+        Return Riff(FilePath, "WAVE", Chunk("fmt ", Format), Info(Title, Artist), Chunk("data", New Byte(8000 * Seconds - 1) {}))
+    End Function
+
+    ''' <summary>An AVI header: Frames of MicroSecondsPerFrame each, Width x Height.</summary>
+    Public Function WriteAvi(ByVal FilePath As String, ByVal Frames As Integer, ByVal MicroSecondsPerFrame As Integer, ByVal Width As Integer, ByVal Height As Integer) As String
+        Dim Header As Byte() = Chunk("avih", Numbers(MicroSecondsPerFrame, 0, 0, 0, Frames, 0, 1, 0, Width, Height, 0, 0, 0, 0))
+        Return Riff(FilePath, "AVI ", Chunk("LIST", Encoding.ASCII.GetBytes("hdrl").Concat(Header)), Info("Movie Title", "Movie Artist"))
+    End Function
+
+    ''' <summary>Calls a protected member such as OnClick, OnTick or ProcessCmdKey.</summary>
+    Public Function Raise(ByVal Target As Object, ByVal Method As String, ByVal ParamArray Args As Object()) As Object
+        Return Target.GetType().GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Target, Args)
+    End Function
+
+    Public Function PressKey(ByVal Form As Form, ByVal Key As Keys) As Boolean
+        Return Raise(Form, "ProcessCmdKey", New Message(), Key)
+    End Function
+
+    ''' <summary>Lets the window's timers tick for a while.</summary>
+    Public Sub Wait(ByVal Milliseconds As Integer)
+        Dim Until As Date = Date.Now.AddMilliseconds(Milliseconds)
+        Do While Date.Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+End Module
