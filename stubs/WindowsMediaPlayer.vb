@@ -203,6 +203,47 @@ Namespace AxWMPLib
             End Set
         End Property
 
+        Public Property stretchToFit() As Boolean
+        Public Property uiMode() As String = "full"
+
+        Private FullScreenValue As Boolean
+        Private SavedBounds As Rectangle
+        Private SavedBorder As FormBorderStyle
+        Private SavedState As FormWindowState
+        Private SavedDock As DockStyle
+        Private SavedIndex As Integer
+
+        ''' <summary>The stand-in fills the screen by making its window borderless and as large as the screen, and covering all of it.</summary>
+        Public Property fullScreen() As Boolean
+            Get
+                Return FullScreenValue
+            End Get
+            Set(ByVal value As Boolean)
+                Dim Window As Form = FindForm()
+                If value = FullScreenValue OrElse Window Is Nothing Then Return
+                FullScreenValue = value
+                If value Then
+                    SavedBounds = Window.Bounds
+                    SavedBorder = Window.FormBorderStyle
+                    SavedState = Window.WindowState
+                    SavedDock = Dock
+                    SavedIndex = Parent.Controls.GetChildIndex(Me)
+                    Window.WindowState = FormWindowState.Normal
+                    Window.FormBorderStyle = FormBorderStyle.None
+                    Window.Bounds = Screen.FromControl(Window).Bounds
+                    Dock = DockStyle.None
+                    Bounds = Parent.ClientRectangle
+                    BringToFront()
+                Else
+                    Window.FormBorderStyle = SavedBorder
+                    Window.Bounds = SavedBounds
+                    Window.WindowState = SavedState
+                    Dock = SavedDock
+                    Parent.Controls.SetChildIndex(Me, SavedIndex)
+                End If
+            End Set
+        End Property
+
         Public ReadOnly Property playState() As WMPLib.WMPPlayState
             Get
                 Return PlayStateValue

@@ -115,6 +115,31 @@ Public Module AllFunctions
 
 #End Region
 
+#Region "Window Functions"
+
+    ''' <summary>
+    ''' Covers the screen behind Player with a black, nearly opaque borderless window; disposing of
+    ''' the window it returns takes it away again. The window is disabled, so that it never takes
+    ''' the keyboard from the player.
+    ''' </summary>
+    Public Function DimLights(ByVal Player As Form) As Form
+        Dim Dimmer As New Form With {.BackColor = Color.Black, .FormBorderStyle = FormBorderStyle.None, .Opacity = 0.9, .ShowInTaskbar = False, .Enabled = False, .StartPosition = FormStartPosition.Manual, .Bounds = Screen.FromControl(Player).Bounds}
+        Dimmer.Show()
+        Player.Activate()
+        Return Dimmer
+    End Function
+
+    ''' <summary>Opens Address in the web browser; Mono's shell opens no addresses on Unix, where xdg-open does it.</summary>
+    Public Sub OpenInBrowser(ByVal Address As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", Address)
+        Else
+            Process.Start(Address)
+        End If
+    End Sub
+
+#End Region
+
     ''' <summary>
     ''' "00:05" keeps one zero, giving "0:05". "05:12" gives "5:12". "0:30" loses both the zero and
     ''' the colon, giving "30".

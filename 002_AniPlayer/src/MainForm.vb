@@ -1,5 +1,13 @@
 Public Class MainForm
 
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        WMP.settings.volume = VolumeBar.Value
+        WMP.stretchToFit = Not FitVideoToWindowToolStripMenuItem.Checked
+        WMP.uiMode = If(UseDefaultUIToolStripMenuItem.Checked, "full", "none")
+        Gears.OSVersionLabel.Text = Environment.OSVersion.Version.ToString()
+        UseAeroThemeToolStripMenuItem.Enabled = Environment.OSVersion.Platform = PlatformID.Win32NT AndAlso New Version(Gears.OSVersionLabel.Text).Major >= 6
+    End Sub
+
 #Region "Open, Save and New Player"
 
     ''' <summary>Plays the media at FilePath, enables what needs media, shows its title and lists its folder.</summary>
@@ -86,6 +94,8 @@ Public Class MainForm
             Case Keys.Space : PlayToolStripMenuItem.PerformClick()
             Case Keys.Right : FastForwardToolStripMenuItem.PerformClick()
             Case Keys.Left : FastReverseToolStripMenuItem.PerformClick()
+            Case Keys.Enter : FullScreenToolStripMenuItem.PerformClick()
+            Case Keys.Escape : WMP.fullScreen = False
             Case Else : Return MyBase.ProcessCmdKey(msg, keyData)
         End Select
         Return True
@@ -273,6 +283,126 @@ Public Class MainForm
     Private Sub VolumeLabelTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeLabelTimer.Tick
         VolumeLabel.Visible = False
         VolumeLabelTimer.Stop()
+    End Sub
+
+#End Region
+
+#Region "Window, View, Options and Help"
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, CloseToolStripMenuItem.Click, CloseBT.Click
+        Close()
+    End Sub
+
+    Private Sub MinimizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimizeToolStripMenuItem.Click, MinBT.Click
+        WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub MaximizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaximizeToolStripMenuItem.Click
+        Zoom(FormWindowState.Maximized)
+    End Sub
+
+    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
+        Zoom(FormWindowState.Normal)
+    End Sub
+
+    ''' <summary>ZoomBT's image tells the state it was last given (Mono reads no maximized state back).</summary>
+    Private Sub ZoomBT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomBT.Click
+        Zoom(If(ZoomBT.Image Is Gears.RestoreImage.Image, FormWindowState.Normal, FormWindowState.Maximized))
+    End Sub
+
+    Private Sub Zoom(ByVal State As FormWindowState)
+        WindowState = State
+        ZoomBT.Image = If(State = FormWindowState.Maximized, Gears.RestoreImage.Image, Gears.MaximizeImage.Image)
+    End Sub
+
+    Private MoveOffset As Point
+
+    Private Sub FormCaptionBar_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FormCaptionBar.MouseDown, Caption.MouseDown
+        If e.Button <> MouseButtons.Left OrElse FormCaptionBar.GetItemAt(e.Location) IsNot Nothing AndAlso sender Is FormCaptionBar Then Return
+        MoveOffset = Cursor.Position - New Size(Location)
+        MoveTimer.Start()
+    End Sub
+
+    Private Sub FormCaptionBar_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FormCaptionBar.MouseUp, Caption.MouseUp
+        MoveTimer.Stop()
+    End Sub
+
+    Private Sub MoveTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveTimer.Tick
+        Location = Cursor.Position - New Size(MoveOffset)
+    End Sub
+
+    Private Sub FullScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullScreenToolStripMenuItem.Click
+        WMP.fullScreen = Not WMP.fullScreen
+    End Sub
+
+    Private Sub FitVideoToWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FitVideoToWindowToolStripMenuItem.Click
+        WMP.stretchToFit = Not FitVideoToWindowToolStripMenuItem.Checked
+    End Sub
+
+    ''' <summary>Resizes the window so that the player's area has the video's frame size; media with no frame changes nothing.</summary>
+    Private Sub FitAniPlayerToVideoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FitAniPlayerToVideoToolStripMenuItem.Click
+        Dim Frame As New Size(WMP.currentMedia.imageSourceWidth, WMP.currentMedia.imageSourceHeight)
+        If Frame.Width > 0 AndAlso Frame.Height > 0 Then Size += Frame - WMP.Size
+    End Sub
+
+    Private Sub NeverToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeverToolStripMenuItem.Click, AlwaysToolStripMenuItem.Click
+        TopMost = sender Is AlwaysToolStripMenuItem
+        AlwaysToolStripMenuItem.Checked = TopMost
+        NeverToolStripMenuItem.Checked = Not TopMost
+    End Sub
+
+    Private Sub UseDefaultUIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseDefaultUIToolStripMenuItem.Click
+        WMP.uiMode = If(UseDefaultUIToolStripMenuItem.Checked, "full", "none")
+    End Sub
+
+    Private Structure Margins
+        Public Left, Right, Top, Bottom As Integer
+    End Structure
+
+    <DllImport("dwmapi.dll")> _
+    Private Shared Function DwmExtendFrameIntoClientArea(ByVal hWnd As IntPtr, ByRef pMarInset As Margins) As Integer
+    End Function
+
+    ''' <summary>Glass over the whole window (margins of -1), or back (margins of 0).</summary>
+    Private Sub UseAeroThemeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseAeroThemeToolStripMenuItem.Click
+        Dim Glass As Integer = If(UseAeroThemeToolStripMenuItem.Checked, -1, 0)
+        DwmExtendFrameIntoClientArea(Handle, New Margins With {.Left = Glass, .Right = Glass, .Top = Glass, .Bottom = Glass})
+    End Sub
+
+    Private LightsDimmer As Form
+
+    Private Sub DimLightsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DimLightsToolStripMenuItem.Click
+        If DimLightsToolStripMenuItem.Checked Then
+            LightsDimmer = DimLights(Me)
+        Else
+            LightsDimmer.Dispose()
+        End If
+    End Sub
+
+    Private Sub GetAdditionalCodecsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetAdditionalCodecsToolStripMenuItem.Click
+        OpenInBrowser("http://www.cccp-project.net/")
+    End Sub
+
+    Friend Const HelpText As String = "Open a file (Ctrl+O), an address (Ctrl+U) or drop a file on the player." & vbCrLf & _
+        "Spacebar: Play/Pause    Right/Left: Fast Forward/Reverse    Ctrl+S: Stop" & vbCrLf & _
+        "Ctrl+Right/Ctrl+Left: Next/Previous File    Ctrl+J: Jump To Time" & vbCrLf & _
+        "Enter: Full Screen (Enter or Escape returns)    Ctrl+Z: SmartPlaylist" & vbCrLf & _
+        "Drag the caption bar to move the window; click the seek bar to seek."
+
+    Private Sub HelpMeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMeToolStripMenuItem.Click
+        MsgBox(HelpText, MsgBoxStyle.Information, "Help Me!!")
+    End Sub
+
+    Friend Function AboutText() As String
+        Return My.Application.Info.Title & " " & My.Application.Info.Version.ToString() & vbCrLf & My.Application.Info.Copyright
+    End Function
+
+    Private Sub AboutQuickTimeCloneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutQuickTimeCloneToolStripMenuItem.Click
+        MsgBox(AboutText(), MsgBoxStyle.Information, "About AniPlayer")
+    End Sub
+
+    Private Sub CurrentTime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrentTime.Tick
+        CurrentTimeLabel.Text = Date.Now.ToString("h:mm tt")
     End Sub
 
 #End Region
