@@ -112,6 +112,11 @@ Public Module AllFunctions
         Return ResultString
     End Function
 
+    ''' <summary>The program's name, version and copyright, for its About message.</summary>
+    Public Function AboutText() As String
+        Return My.Application.Info.Title & " " & My.Application.Info.Version.ToString() & vbCrLf & My.Application.Info.Copyright
+    End Function
+
 
 #End Region
 

@@ -393,10 +393,6 @@ Public Class MainForm
         MsgBox(HelpText, MsgBoxStyle.Information, "Help Me!!")
     End Sub
 
-    Friend Function AboutText() As String
-        Return My.Application.Info.Title & " " & My.Application.Info.Version.ToString() & vbCrLf & My.Application.Info.Copyright
-    End Function
-
     Private Sub AboutQuickTimeCloneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutQuickTimeCloneToolStripMenuItem.Click
         MsgBox(AboutText(), MsgBoxStyle.Information, "About AniPlayer")
     End Sub

@@ -49,6 +49,23 @@ Public Module TestMedia
         Return Raise(Form, "ProcessCmdKey", New Message(), Key)
     End Function
 
+    ''' <summary>What Click hands to the web browser: a stand-in xdg-open, first on the PATH, writes it down.</summary>
+    Public Function OpenedInBrowser(ByVal Click As Action) As String
+        Dim Folder As String = NewFolder()
+        Dim Opened As String = Path.Combine(Folder, "opened")
+        File.WriteAllText(Path.Combine(Folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" > " & Opened & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(Folder, "xdg-open")).WaitForExit()
+        Dim SavedPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Folder & ":" & SavedPath)
+        Try
+            Click()
+            Wait(1000)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", SavedPath)
+        End Try
+        Return File.ReadAllText(Opened).Trim()
+    End Function
+
     ''' <summary>Lets the window's timers tick for a while.</summary>
     Public Sub Wait(ByVal Milliseconds As Integer)
         Dim Until As Date = Date.Now.AddMilliseconds(Milliseconds)

@@ -39,6 +39,14 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub MinBTMinimizesTheWindow()
+        Dim Form = NewMainForm()
+        Form.MinBT.PerformClick()
+        Wait(500)
+        Assert.Equal(FormWindowState.Minimized, Form.WindowState)
+    End Sub
+
+    <Fact>
     Public Sub DraggingTheCaptionMovesTheWindowButAMenuDoesNot()
         Dim Form = NewMainForm()
         Raise(Form.FormCaptionBar, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, Form.FileToolStripMenuItem.Bounds.X + 2, 5, 0))
@@ -122,24 +130,14 @@ Public Class WindowTests
 
     <Fact>
     Public Sub GetAdditionalCodecsOpensTheCodecPackPageInTheBrowser()
-        Dim Opened As String = Path.Combine(Folder, "opened")
-        File.WriteAllText(Path.Combine(Folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" > " & Opened & vbLf)
-        Process.Start("chmod", "+x " & Path.Combine(Folder, "xdg-open")).WaitForExit()
-        Dim SavedPath As String = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", Folder & ":" & SavedPath)
-        Try
-            NewMainForm().GetAdditionalCodecsToolStripMenuItem.PerformClick()
-            Wait(1000)
-        Finally
-            Environment.SetEnvironmentVariable("PATH", SavedPath)
-        End Try
-        Assert.Equal("http://www.cccp-project.net/", File.ReadAllText(Opened).Trim())
+        Dim Form = NewMainForm()
+        Assert.Equal("http://www.cccp-project.net/", OpenedInBrowser(AddressOf Form.GetAdditionalCodecsToolStripMenuItem.PerformClick))
     End Sub
 
     <Fact>
     Public Sub HelpAndAboutTellTheKeysAndTheProgram()
         Assert.Contains("Spacebar: Play/Pause", AniPlayer.MainForm.HelpText)
-        Assert.Equal("AniPlayer 1.0.0.0" & vbCrLf & "Copyright © AniPlayer developers", NewMainForm().AboutText())
+        Assert.Equal("AniPlayer 1.0.0.0" & vbCrLf & "Copyright © AniPlayer developers", AniPlayer.AboutText())
     End Sub
 
     <Fact>
