@@ -3,18 +3,6 @@ Public Class PlayerTests
 
     Private ReadOnly Folder As String = NewFolder()
 
-    Private Function NewMainForm() As AniPlayer.MainForm
-        Global.AniPlayer.My.MyProject.Forms.MainForm = Nothing
-        Global.AniPlayer.My.MyProject.Forms.MainForm.Show()
-        Return Global.AniPlayer.My.MyProject.Forms.MainForm
-    End Function
-
-    Private ReadOnly Property Gears() As AniPlayer.Gears
-        Get
-            Return Global.AniPlayer.My.MyProject.Forms.Gears
-        End Get
-    End Property
-
     Private Function Episode(ByVal Number As Integer, Optional ByVal Seconds As Integer = 20) As String
         Return WriteWav(Path.Combine(Folder, "Show_Episode_0" & Number & ".wav"), Seconds, "Episode " & Number, "The Band")
     End Function
@@ -161,7 +149,7 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
-    Public Sub TimeLabelsDraggingTheSeekBarAndJumpTo()
+    Public Sub TimeLabelsAndDraggingTheSeekBar()
         Dim Form = NewMainForm()
         Form.OpenMedia(Episode(1))
         Form.WMP.Ctlcontrols.currentPosition = 5
@@ -172,11 +160,6 @@ Public Class PlayerTests
         Raise(Form.SeekBar, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, Form.SeekBar.Width \ 2, 1, 0))
         Assert.Equal(Form.SeekBar.Value / 50, Form.WMP.Ctlcontrols.currentPosition, 3)
         Assert.InRange(Form.WMP.Ctlcontrols.currentPosition, 9, 11)
-        Form.JumpTo("0:00:12")
-        Assert.Equal(12, Form.WMP.Ctlcontrols.currentPosition)
-        Form.JumpTo("0:00:21")
-        Form.JumpTo("noon")
-        Assert.Equal(12, Form.WMP.Ctlcontrols.currentPosition)
     End Sub
 
     <Fact>

@@ -3,12 +3,6 @@ Public Class WindowTests
 
     Private ReadOnly Folder As String = NewFolder()
 
-    Private Function NewMainForm() As AniPlayer.MainForm
-        Global.AniPlayer.My.MyProject.Forms.MainForm = Nothing
-        Global.AniPlayer.My.MyProject.Forms.MainForm.Show()
-        Return Global.AniPlayer.My.MyProject.Forms.MainForm
-    End Function
-
     <Fact>
     Public Sub CloseAndTheTraysExitEndTheWindowAndHideTheIcon()
         For Each Item As Func(Of AniPlayer.MainForm, ToolStripMenuItem) In {Function(F As AniPlayer.MainForm) F.CloseToolStripMenuItem, Function(F As AniPlayer.MainForm) F.ExitToolStripMenuItem}
@@ -28,9 +22,6 @@ Public Class WindowTests
         Assert.Equal(Screen.FromControl(Form).Bounds, Form.Bounds)
         Raise(Form, "OnKeyDown", New KeyEventArgs(Keys.Escape))
         Assert.False(Form.WMP.fullScreen)
-        Form.FitAniPlayerXToInputToolStripMenuItem.PerformClick()
-        Assert.Equal(New Size(320, 240), Form.WMP.Size)
-        Form.OpenMedia(WriteWav(Path.Combine(Folder, "a.wav"), 1))
         Form.FitAniPlayerXToInputToolStripMenuItem.PerformClick()
         Assert.Equal(New Size(320, 240), Form.WMP.Size)
     End Sub

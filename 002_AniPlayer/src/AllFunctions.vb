@@ -134,6 +134,20 @@ Public Module AllFunctions
         Return Dimmer
     End Function
 
+    ''' <summary>Resizes Window so that Player's area has the video's frame size; media with no frame changes nothing.</summary>
+    Public Sub FitToVideo(ByVal Window As Form, ByVal Player As AxWMPLib.AxWindowsMediaPlayer)
+        Dim Frame As New Size(Player.currentMedia.imageSourceWidth, Player.currentMedia.imageSourceHeight)
+        If Frame.Width > 0 AndAlso Frame.Height > 0 Then Window.Size += Frame - Player.Size
+    End Sub
+
+    ''' <summary>Seeks Player to a time given as h:mm:ss; a time past the end, or not a time, changes nothing.</summary>
+    Public Sub JumpTo(ByVal Player As AxWMPLib.AxWindowsMediaPlayer, ByVal Answer As String)
+        Dim Time As TimeSpan
+        If TimeSpan.TryParseExact(Answer, "h\:mm\:ss", Nothing, Time) AndAlso Time.TotalSeconds <= Player.currentMedia.duration Then
+            Player.Ctlcontrols.currentPosition = Time.TotalSeconds
+        End If
+    End Sub
+
     ''' <summary>Opens Address in the web browser; Mono's shell opens no addresses on Unix, where xdg-open does it.</summary>
     Public Sub OpenInBrowser(ByVal Address As String)
         If Environment.OSVersion.Platform = PlatformID.Unix Then

@@ -3,12 +3,6 @@ Public Class PlayerTests
 
     Private ReadOnly Folder As String = NewFolder()
 
-    Private Function NewMainForm() As AniPlayer.MainForm
-        Global.AniPlayer.My.MyProject.Forms.MainForm = Nothing
-        Global.AniPlayer.My.MyProject.Forms.MainForm.Show()
-        Return Global.AniPlayer.My.MyProject.Forms.MainForm
-    End Function
-
     Private Function Episode(ByVal Number As Integer, Optional ByVal Seconds As Integer = 20) As String
         Return WriteWav(Path.Combine(Folder, "Show_Episode_0" & Number & ".wav"), Seconds)
     End Function
@@ -68,10 +62,10 @@ Public Class PlayerTests
     Public Sub PlayPausesStopsAndScansFromButtonsMenusAndKeys()
         Dim Form = NewMainForm()
         Form.OpenMedia(Episode(1))
-        Assert.Same(Global.AniPlayer.My.MyProject.Forms.Gears.NormalPause.Image, Form.PlayButton.Image)
+        Assert.Same(Gears.NormalPause.Image, Form.PlayButton.Image)
         Assert.True(PressKey(Form, Keys.Space))
         Assert.Equal(WMPPlayState.wmppsPaused, Form.WMP.playState)
-        Assert.Same(Global.AniPlayer.My.MyProject.Forms.Gears.NormalPlay.Image, Form.PlayButton.Image)
+        Assert.Same(Gears.NormalPlay.Image, Form.PlayButton.Image)
         Assert.Equal("Paused", Form.StatusLabel.Text)
         Raise(Form.PlayButton, "OnClick", EventArgs.Empty)
         Assert.Equal(WMPPlayState.wmppsPlaying, Form.WMP.playState)
@@ -101,10 +95,10 @@ Public Class PlayerTests
         Assert.Equal(250, Form.SeekBar.Value)
         Raise(Form.SeekBar, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, Form.SeekBar.Width \ 2, 1, 0))
         Assert.Equal(10, Form.WMP.Ctlcontrols.currentPosition, 1)
-        Form.JumpTo("0:00:12")
+        AniPlayer.JumpTo(Form.WMP, "0:00:12")
         Assert.Equal(12, Form.WMP.Ctlcontrols.currentPosition)
-        Form.JumpTo("0:00:21")
-        Form.JumpTo("twelve")
+        AniPlayer.JumpTo(Form.WMP, "0:00:21")
+        AniPlayer.JumpTo(Form.WMP, "twelve")
         Assert.Equal(12, Form.WMP.Ctlcontrols.currentPosition)
     End Sub
 

@@ -1,5 +1,21 @@
-''' <summary>Small RIFF media files that the tests write, and calls into what a click, a key or a tick runs.</summary>
+''' <summary>
+''' The program's window, small RIFF media files that the tests write, and calls into what a click, a
+''' key or a tick runs. Both test projects compile this file, each against its own program.
+''' </summary>
 Public Module TestMedia
+
+    ''' <summary>A new MainForm as the program shows it, in place of the last one.</summary>
+    Public Function NewMainForm() As AniPlayer.MainForm
+        Global.AniPlayer.My.MyProject.Forms.MainForm = Nothing
+        Global.AniPlayer.My.MyProject.Forms.MainForm.Show()
+        Return Global.AniPlayer.My.MyProject.Forms.MainForm
+    End Function
+
+    Public ReadOnly Property Gears() As AniPlayer.Gears
+        Get
+            Return Global.AniPlayer.My.MyProject.Forms.Gears
+        End Get
+    End Property
 
     Public Function NewFolder() As String
         Dim Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())

@@ -3,18 +3,6 @@ Public Class WindowTests
 
     Private ReadOnly Folder As String = NewFolder()
 
-    Private Function NewMainForm() As AniPlayer.MainForm
-        Global.AniPlayer.My.MyProject.Forms.MainForm = Nothing
-        Global.AniPlayer.My.MyProject.Forms.MainForm.Show()
-        Return Global.AniPlayer.My.MyProject.Forms.MainForm
-    End Function
-
-    Private ReadOnly Property Gears() As AniPlayer.Gears
-        Get
-            Return Global.AniPlayer.My.MyProject.Forms.Gears
-        End Get
-    End Property
-
     <Fact>
     Public Sub ExitAndCloseBTCloseTheWindow()
         Dim Form = NewMainForm()
