@@ -41,11 +41,7 @@ Public Class PlayerTests
 
     <Fact>
     Public Sub NewPlayerStartsAnotherProcess()
-        Dim Form = NewMainForm()
-        Dim Before As Integer() = Process.GetProcesses().Select(Function(P) P.Id).ToArray()
-        Form.NewPlayerToolStripMenuItem.PerformClick()
-        Wait(1000)
-        Dim Started = Process.GetProcesses().Where(Function(P) Not Before.Contains(P.Id) AndAlso File.Exists("/proc/" & P.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & P.Id & "/cmdline").Contains("AniPlayer.exe")).ToList()
+        Dim Started = ProcessesStartedBy(AddressOf NewMainForm().NewPlayerToolStripMenuItem.PerformClick, "AniPlayer.exe")
         Assert.Single(Started)
         Started(0).Kill()
     End Sub

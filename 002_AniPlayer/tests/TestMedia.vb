@@ -65,6 +65,14 @@ Public Module TestMedia
         Return Raise(Form, "ProcessCmdKey", New Message(), Key)
     End Function
 
+    ''' <summary>The processes that Click starts whose command line names Program.</summary>
+    Public Function ProcessesStartedBy(ByVal Click As Action, ByVal Program As String) As List(Of Process)
+        Dim Before As Integer() = Process.GetProcesses().Select(Function(P) P.Id).ToArray()
+        Click()
+        Wait(1000)
+        Return Process.GetProcesses().Where(Function(P) Not Before.Contains(P.Id) AndAlso File.Exists("/proc/" & P.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & P.Id & "/cmdline").Contains(Program)).ToList()
+    End Function
+
     ''' <summary>What Click hands to the web browser: a stand-in xdg-open, first on the PATH, writes it down.</summary>
     Public Function OpenedInBrowser(ByVal Click As Action) As String
         Dim Folder As String = NewFolder()
