@@ -232,6 +232,8 @@ Namespace AxWMPLib
                     Window.FormBorderStyle = FormBorderStyle.None
                     Window.Bounds = Screen.FromControl(Window).Bounds
                     Dock = DockStyle.None
+                    ' Other bounds first: on a second entry Mono keeps the old real size for the same bounds.
+                    Bounds = Rectangle.Empty
                     Bounds = Parent.ClientRectangle
                     BringToFront()
                 Else

@@ -2,6 +2,7 @@ Public Class MainForm
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         WMP.settings.volume = VolumeBar.Value
+        AddHandler VolumeToolStripMenuItem.DropDown.Closed, AddressOf VolumeToolStripMenuItem_DropDownClosed
         WMP.stretchToFit = Not FitVideoToWindowToolStripMenuItem.Checked
         WMP.uiMode = If(UseDefaultUIToolStripMenuItem.Checked, "full", "none")
         Gears.OSVersionLabel.Text = Environment.OSVersion.Version.ToString()
@@ -13,9 +14,10 @@ Public Class MainForm
     ''' <summary>Plays the media at FilePath, enables what needs media, shows its title and lists its folder.</summary>
     Friend Sub OpenMedia(ByVal FilePath As String)
         WMP.URL = FilePath
-        For Each Item As ToolStripItem In New ToolStripItem() {SaveAsToolStripMenuItem, PlayNextEpisodeToolStripMenuItem, PlayPreviousEpisodeToolStripMenuItem, FullScreenToolStripMenuItem, FitAniPlayerToVideoToolStripMenuItem, ShowSmartPlaylistToolStripMenuItem, ShowMoviePropertiesToolStripMenuItem, PlayToolStripMenuItem, StopToolStripMenuItem, FastForwardToolStripMenuItem, FastReverseToolStripMenuItem, ReplayFileToolStripMenuItem, JumpToToolStripMenuItem, TurnRepeatOnToolStripMenuItem, IgnoreFileTypeToolStripMenuItem, IgnoreFileTypeToolStripMenuItem1, SelectCurrentFileToolStripMenuItem1}
+        For Each Item As ToolStripItem In New ToolStripItem() {PlayNextEpisodeToolStripMenuItem, PlayPreviousEpisodeToolStripMenuItem, FullScreenToolStripMenuItem, FitAniPlayerToVideoToolStripMenuItem, ShowSmartPlaylistToolStripMenuItem, ShowMoviePropertiesToolStripMenuItem, PlayToolStripMenuItem, StopToolStripMenuItem, FastForwardToolStripMenuItem, FastReverseToolStripMenuItem, ReplayFileToolStripMenuItem, JumpToToolStripMenuItem, TurnRepeatOnToolStripMenuItem, IgnoreFileTypeToolStripMenuItem, IgnoreFileTypeToolStripMenuItem1, SelectCurrentFileToolStripMenuItem1}
             Item.Enabled = True
         Next
+        SaveAsToolStripMenuItem.Enabled = File.Exists(WMP.URL)
         SmartPlaylistButton.Enabled = True
         ShowTitle()
         ListFolder()
@@ -158,6 +160,10 @@ Public Class MainForm
         If Not AlwaysShowTimePreviewToolStripMenuItem.Checked Then PreviewTimeLabel.Visible = False
     End Sub
 
+    Private Sub AlwaysShowTimePreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlwaysShowTimePreviewToolStripMenuItem.Click
+        PreviewTimeLabel.Visible = AlwaysShowTimePreviewToolStripMenuItem.Checked
+    End Sub
+
     Private Sub JumpToToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JumpToToolStripMenuItem.Click
         JumpTo(WMP, InputBox("Jump to (h:mm:ss):", "Jump To Specific Time", FormatTime(WMP.Ctlcontrols.currentPosition)))
     End Sub
@@ -214,7 +220,8 @@ Public Class MainForm
     End Sub
 
     Friend Sub ChangeSmartPlaylistSize(ByVal Answer As String)
-        If IsNumeric(Answer) Then SmartPlaylistPanel.Width = CInt(Answer)
+        Dim Width As Integer
+        If Integer.TryParse(Answer, Width) Then SmartPlaylistPanel.Width = Width
     End Sub
 
     ''' <summary>Plays the file Offset places away in SmartPlaylist; nothing past either end.</summary>
@@ -264,12 +271,19 @@ Public Class MainForm
         VolumeLabelTimer.Start()
     End Sub
 
-    Private Sub VolumeToolStripTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VolumeToolStripTextBox.KeyDown
+    ''' <summary>On KeyUp: Mono gives the text box no KeyDown for Enter.</summary>
+    Private Sub VolumeToolStripTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VolumeToolStripTextBox.KeyUp
         If e.KeyCode <> Keys.Enter Then Return
         If IsNumeric(VolumeToolStripTextBox.Text) AndAlso VolumeToolStripTextBox.Text >= 0 AndAlso VolumeToolStripTextBox.Text <= 100 Then
             VolumeBar.Value = CInt(VolumeToolStripTextBox.Text)
         End If
         VolumeToolStripTextBox.Text = VolumeBar.Value
+        Focus()
+    End Sub
+
+    ''' <summary>Mono leaves the keyboard in the closed drop-down's text box: the window takes it back, after Enter's KeyUp where Enter closed it.</summary>
+    Private Sub VolumeToolStripMenuItem_DropDownClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs)
+        If e.CloseReason <> ToolStripDropDownCloseReason.ItemClicked Then Focus()
     End Sub
 
     Private Sub VolumeLabelTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeLabelTimer.Tick

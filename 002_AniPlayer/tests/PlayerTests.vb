@@ -37,6 +37,7 @@ Public Class PlayerTests
         Assert.Equal(WMPPlayState.wmppsPlaying, Form.WMP.playState)
         Assert.Equal("04", Form.EpisodeTitle.Text)
         Assert.Empty(Form.SmartPlaylist.Items)
+        Assert.False(Form.SaveAsToolStripMenuItem.Enabled)
     End Sub
 
     <Fact>
@@ -106,11 +107,13 @@ Public Class PlayerTests
         Raise(Form.SeekBar, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, X, 1, 0))
         Assert.True(Form.PreviewTimeLabel.Visible)
         Assert.Equal("0:00:0" & Int(X / Form.SeekBar.Width * 20), Form.PreviewTimeLabel.Text)
+        Raise(Form.PreviewTimeLabelTimer, "OnTick", EventArgs.Empty)
+        Assert.False(Form.PreviewTimeLabel.Visible)
         Form.AlwaysShowTimePreviewToolStripMenuItem.PerformClick()
+        Assert.True(Form.PreviewTimeLabel.Visible)
         Raise(Form.PreviewTimeLabelTimer, "OnTick", EventArgs.Empty)
         Assert.True(Form.PreviewTimeLabel.Visible)
         Form.AlwaysShowTimePreviewToolStripMenuItem.PerformClick()
-        Raise(Form.PreviewTimeLabelTimer, "OnTick", EventArgs.Empty)
         Assert.False(Form.PreviewTimeLabel.Visible)
     End Sub
 
@@ -137,6 +140,7 @@ Public Class PlayerTests
         Assert.Equal("Show_Episode_03.wav", Form.SmartPlaylist.SelectedItem)
         Dim Width As Integer = Form.SmartPlaylistPanel.Width
         Form.ChangeSmartPlaylistSize("wide")
+        Form.ChangeSmartPlaylistSize("99999999999")
         Assert.Equal(Width, Form.SmartPlaylistPanel.Width)
         Form.ChangeSmartPlaylistSize("300")
         Assert.Equal(300, Form.SmartPlaylistPanel.Width)
@@ -186,10 +190,15 @@ Public Class PlayerTests
         Assert.True(Form.VolumeLabel.Visible)
         For Each Typed As String In {"70", "loud", "150"}
             Form.VolumeToolStripTextBox.Text = Typed
-            Raise(Form.VolumeToolStripTextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            CloseDropDownOf(Form.VolumeToolStripTextBox, ToolStripDropDownCloseReason.ItemClicked)
+            Assert.True(Form.VolumeToolStripTextBox.Focused)
+            Raise(Form.VolumeToolStripTextBox, "OnKeyUp", New KeyEventArgs(Keys.Enter))
             Assert.Equal(70, Form.VolumeBar.Value)
             Assert.Equal("70", Form.VolumeToolStripTextBox.Text)
+            Assert.True(Form.ContainsFocus)
         Next
+        CloseDropDownOf(Form.VolumeToolStripTextBox, ToolStripDropDownCloseReason.AppClicked)
+        Assert.True(Form.ContainsFocus)
         Assert.Equal(70, Form.WMP.settings.volume)
         Raise(Form.VolumeLabelTimer, "OnTick", EventArgs.Empty)
         Assert.False(Form.VolumeLabel.Visible)

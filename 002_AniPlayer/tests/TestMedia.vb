@@ -90,6 +90,23 @@ Public Module TestMedia
         Return File.ReadAllText(Opened).Trim()
     End Function
 
+    ''' <summary>Closes Box's drop-down for Reason with the keyboard in Box, as Mono does on Enter (ItemClicked) or a click elsewhere (AppClicked).</summary>
+    Public Sub CloseDropDownOf(ByVal Box As ToolStripTextBox, ByVal Reason As ToolStripDropDownCloseReason)
+        Dim Owner As ToolStripDropDownItem = Box.OwnerItem
+        Owner.ShowDropDown()
+        Wait(100)
+        Box.Focus()
+        Owner.DropDown.Close(Reason)
+    End Sub
+
+    ''' <summary>The colour that the screen shows at Point.</summary>
+    Public Function ScreenColor(ByVal Point As Point) As Color
+        Using Shot As New Bitmap(1, 1), Canvas As Graphics = Graphics.FromImage(Shot)
+            Canvas.CopyFromScreen(Point, Point.Empty, New Size(1, 1))
+            Return Shot.GetPixel(0, 0)
+        End Using
+    End Function
+
     ''' <summary>Lets the window's timers tick for a while.</summary>
     Public Sub Wait(ByVal Milliseconds As Integer)
         Dim Until As Date = Date.Now.AddMilliseconds(Milliseconds)

@@ -62,6 +62,8 @@ Public Class WindowTests
         Assert.False(Form.WMP.fullScreen)
         Assert.Equal(Bounds, Form.Bounds)
         PressKey(Form, Keys.Enter)
+        Wait(500)
+        Assert.Equal(Color.Black.ToArgb(), ScreenColor(Form.FormCaptionBar.PointToScreen(New Point(5, 5))).ToArgb())
         PressKey(Form, Keys.Enter)
         Assert.False(Form.WMP.fullScreen)
     End Sub
