@@ -41,6 +41,7 @@ Public Class PlayerTests
         Assert.Equal(WMPPlayState.wmppsPlaying, Form.WMP.playState)
         Assert.Equal("Show Episode 04", Form.StatusLabel.Text)
         Assert.Empty(Form.SmartPlaylist.Items)
+        Assert.False(Form.SaveMediaAsToolStripMenuItem.Enabled)
     End Sub
 
     <Fact>
@@ -117,6 +118,7 @@ Public Class PlayerTests
         PlayToTheEnd(Form)
         Assert.Equal(Episode(2), Form.WMP.URL)
         Assert.Equal(WMPPlayState.wmppsPlaying, Form.WMP.playState)
+        Assert.InRange(Form.WMP.Ctlcontrols.currentPosition, 0, 1)
         Form.SinglePlayToolStripMenuItem.PerformClick()
         PlayToTheEnd(Form)
         Assert.Equal(WMPPlayState.wmppsStopped, Form.WMP.playState)
@@ -165,15 +167,21 @@ Public Class PlayerTests
         Assert.Equal(30, Form.WMP.settings.volume)
         Assert.Equal("30", Form.VolumeToolStripTextBox1.Text)
         Form.VolumeToolStripTextBox1.Text = "70"
-        Raise(Form.VolumeToolStripTextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(Form.VolumeToolStripTextBox1, "OnKeyUp", New KeyEventArgs(Keys.Enter))
         Assert.Equal(70, Form.WMP.settings.volume)
         Assert.Equal("70", Form.VolumeToolStripTextBox.Text)
         For Each Typed As String In {"loud", "101"}
             Form.VolumeToolStripTextBox.Text = Typed
-            Raise(Form.VolumeToolStripTextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            CloseDropDownOf(Form.VolumeToolStripTextBox, ToolStripDropDownCloseReason.ItemClicked)
+            Assert.True(Form.VolumeToolStripTextBox.Focused)
+            Raise(Form.VolumeToolStripTextBox, "OnKeyUp", New KeyEventArgs(Keys.Enter))
             Assert.Equal("70", Form.VolumeToolStripTextBox.Text)
+            Assert.True(Form.ContainsFocus)
         Next
         Assert.Equal(70, Form.VolumeBar.Value)
+        Form.NotifyIconContextMenuStrip.Show(Form, Point.Empty)
+        CloseDropDownOf(Form.VolumeToolStripTextBox1, ToolStripDropDownCloseReason.AppClicked)
+        Assert.True(Form.ContainsFocus)
     End Sub
 
     <Fact>
@@ -202,6 +210,7 @@ Public Class PlayerTests
         Assert.Equal(2, Form.SmartPlaylist.SelectedIndex)
         Dim Width As Integer = Form.SmartPlaylistPanel.Width
         Form.ChangePlaylistSize("wide")
+        Form.ChangePlaylistSize("99999999999")
         Assert.Equal(Width, Form.SmartPlaylistPanel.Width)
         Form.ChangePlaylistSize("300")
         Assert.Equal(300, Form.SmartPlaylistPanel.Width)

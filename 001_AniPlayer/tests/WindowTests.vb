@@ -50,6 +50,10 @@ Public Class WindowTests
         Form.DimDesktopToolStripMenuItem.PerformClick()
         Dim Dimmer As Form = Application.OpenForms.Cast(Of Form)().Single(Function(F) F.FormBorderStyle = FormBorderStyle.None AndAlso F.BackColor = Color.Black)
         Assert.Equal(Screen.FromControl(Form).Bounds, Dimmer.Bounds)
+        Dimmer.BringToFront()
+        Raise(Dimmer, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Wait(500)
+        Assert.Equal(Color.White.ToArgb(), ScreenColor(Form.SearchTextBox.PointToScreen(New Point(5, 5))).ToArgb())
         Form.DimDesktopToolStripMenuItem.PerformClick()
         Assert.True(Dimmer.IsDisposed)
     End Sub
@@ -60,13 +64,17 @@ Public Class WindowTests
         Form.ShowIconInSystemTrayToolStripMenuItem.PerformClick()
         Assert.False(Form.MainNotifyIcon.Visible)
         Form.MinimizeToSystemTrayToolStripMenuItem.PerformClick()
+        Dim Location As Point = Form.Location
         Form.WindowState = FormWindowState.Minimized
         Wait(500)
-        Assert.False(Form.ShowInTaskbar)
+        Assert.False(Form.Visible)
         Assert.True(Form.MainNotifyIcon.Visible)
         Form.ShowAniPlayerXToolStripMenuItem.PerformClick()
-        Assert.True(Form.ShowInTaskbar)
+        Wait(500)
+        Assert.True(Form.Visible)
         Assert.Equal(FormWindowState.Normal, Form.WindowState)
+        Assert.Equal(Location, Form.Location)
+        Assert.False(Form.MainNotifyIcon.Visible)
     End Sub
 
     <Fact>

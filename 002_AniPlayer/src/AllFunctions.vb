@@ -125,10 +125,11 @@ Public Module AllFunctions
     ''' <summary>
     ''' Covers the screen behind Player with a black, nearly opaque borderless window; disposing of
     ''' the window it returns takes it away again. The window is disabled, so that it never takes
-    ''' the keyboard from the player.
+    ''' the keyboard from the player, and a click on it brings the player in front again.
     ''' </summary>
     Public Function DimLights(ByVal Player As Form) As Form
         Dim Dimmer As New Form With {.BackColor = Color.Black, .FormBorderStyle = FormBorderStyle.None, .Opacity = 0.9, .ShowInTaskbar = False, .Enabled = False, .StartPosition = FormStartPosition.Manual, .Bounds = Screen.FromControl(Player).Bounds}
+        AddHandler Dimmer.MouseDown, Sub() Player.Activate()
         Dimmer.Show()
         Player.Activate()
         Return Dimmer
