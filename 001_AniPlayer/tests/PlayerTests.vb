@@ -182,6 +182,7 @@ Public Class PlayerTests
         Form.NotifyIconContextMenuStrip.Show(Form, Point.Empty)
         CloseDropDownOf(Form.VolumeToolStripTextBox1, ToolStripDropDownCloseReason.AppClicked)
         Assert.True(Form.ContainsFocus)
+        Form.NotifyIconContextMenuStrip.Close()
     End Sub
 
     <Fact>
