@@ -53,8 +53,9 @@ Public Class MainForm
         If SFD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then SaveMedia(SFD.FileName)
     End Sub
 
+    ''' <summary>Copies the media to Target; the media itself as Target is left as it is (copying a file onto itself empties it).</summary>
     Friend Sub SaveMedia(ByVal Target As String)
-        My.Computer.FileSystem.CopyFile(WMP.URL, Target, True)
+        If Path.GetFullPath(Target) <> Path.GetFullPath(WMP.URL) Then My.Computer.FileSystem.CopyFile(WMP.URL, Target, True)
     End Sub
 
 #End Region

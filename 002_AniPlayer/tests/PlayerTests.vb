@@ -53,6 +53,8 @@ Public Class PlayerTests
         Form.OpenMedia(Episode(1))
         Form.SaveMedia(Path.Combine(Folder, "copy.wav"))
         Assert.Equal(File.ReadAllBytes(Episode(1)), File.ReadAllBytes(Path.Combine(Folder, "copy.wav")))
+        Form.SaveMedia(Form.WMP.URL)
+        Assert.Equal(File.ReadAllBytes(Path.Combine(Folder, "copy.wav")), File.ReadAllBytes(Form.WMP.URL))
     End Sub
 
     <Fact>
