@@ -141,6 +141,11 @@ Public Module AllFunctions
         If Frame.Width > 0 AndAlso Frame.Height > 0 Then Window.Size += Frame - Player.Size
     End Sub
 
+    ''' <summary>Copies Player's media to Target; the media itself as Target is left as it is (copying a file onto itself empties it).</summary>
+    Public Sub SaveMedia(ByVal Player As AxWMPLib.AxWindowsMediaPlayer, ByVal Target As String)
+        If Path.GetFullPath(Target) <> Path.GetFullPath(Player.URL) Then My.Computer.FileSystem.CopyFile(Player.URL, Target, True)
+    End Sub
+
     ''' <summary>Seeks Player to a time given as h:mm:ss; a time past the end, or not a time, changes nothing.</summary>
     Public Sub JumpTo(ByVal Player As AxWMPLib.AxWindowsMediaPlayer, ByVal Answer As String)
         Dim Time As TimeSpan

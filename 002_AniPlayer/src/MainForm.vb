@@ -50,12 +50,7 @@ Public Class MainForm
 
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
         SFD.FileName = Path.GetFileName(WMP.URL)
-        If SFD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then SaveMedia(SFD.FileName)
-    End Sub
-
-    ''' <summary>Copies the media to Target; the media itself as Target is left as it is (copying a file onto itself empties it).</summary>
-    Friend Sub SaveMedia(ByVal Target As String)
-        If Path.GetFullPath(Target) <> Path.GetFullPath(WMP.URL) Then My.Computer.FileSystem.CopyFile(WMP.URL, Target, True)
+        If SFD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then SaveMedia(WMP, SFD.FileName)
     End Sub
 
 #End Region

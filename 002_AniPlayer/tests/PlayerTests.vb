@@ -51,9 +51,9 @@ Public Class PlayerTests
     Public Sub SaveMediaCopiesTheFile()
         Dim Form = NewMainForm()
         Form.OpenMedia(Episode(1))
-        Form.SaveMedia(Path.Combine(Folder, "copy.wav"))
+        SaveMedia(Form.WMP, Path.Combine(Folder, "copy.wav"))
         Assert.Equal(File.ReadAllBytes(Episode(1)), File.ReadAllBytes(Path.Combine(Folder, "copy.wav")))
-        Form.SaveMedia(Form.WMP.URL)
+        SaveMedia(Form.WMP, Form.WMP.URL)
         Assert.Equal(File.ReadAllBytes(Path.Combine(Folder, "copy.wav")), File.ReadAllBytes(Form.WMP.URL))
     End Sub
 
