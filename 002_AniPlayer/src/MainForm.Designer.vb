@@ -67,7 +67,7 @@ Partial Class MainForm
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FullScreenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FitVideoToWindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UseDefaultVideoSizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FitAniPlayerToVideoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator
         Me.ShowSmartPlaylistToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -82,7 +82,7 @@ Partial Class MainForm
         Me.VolumeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.VolumeToolStripTextBox = New System.Windows.Forms.ToolStripTextBox
         Me.JumpToToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UseDefaultUIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UseAeroThemeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator
@@ -432,7 +432,7 @@ Partial Class MainForm
         Me.FormCaptionBar.AutoSize = False
         Me.FormCaptionBar.BackColor = System.Drawing.Color.Transparent
         Me.FormCaptionBar.ContextMenuStrip = Me.CaptionBarMenuStrip
-        Me.FormCaptionBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ViewToolStripMenuItem, Me.PlaybackToolStripMenuItem, Me.EditToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.FormCaptionBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ViewToolStripMenuItem, Me.PlaybackToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.FormCaptionBar.Location = New System.Drawing.Point(0, 0)
         Me.FormCaptionBar.Name = "FormCaptionBar"
         Me.FormCaptionBar.Size = New System.Drawing.Size(642, 22)
@@ -535,7 +535,7 @@ Partial Class MainForm
         '
         'ViewToolStripMenuItem
         '
-        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FullScreenToolStripMenuItem, Me.FitVideoToWindowToolStripMenuItem, Me.FitAniPlayerToVideoToolStripMenuItem, Me.ToolStripSeparator11, Me.ShowSmartPlaylistToolStripMenuItem, Me.ShowMoviePropertiesToolStripMenuItem})
+        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FullScreenToolStripMenuItem, Me.UseDefaultVideoSizeToolStripMenuItem, Me.FitAniPlayerToVideoToolStripMenuItem, Me.ToolStripSeparator11, Me.ShowSmartPlaylistToolStripMenuItem, Me.ShowMoviePropertiesToolStripMenuItem})
         Me.ViewToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ViewToolStripMenuItem.ForeColor = System.Drawing.Color.DeepSkyBlue
         Me.ViewToolStripMenuItem.Name = "ViewToolStripMenuItem"
@@ -552,14 +552,14 @@ Partial Class MainForm
         Me.FullScreenToolStripMenuItem.Text = "&Full Screen"
         Me.FullScreenToolStripMenuItem.ToolTipText = "Full Screen"
         '
-        'FitVideoToWindowToolStripMenuItem
+        'UseDefaultVideoSizeToolStripMenuItem
         '
-        Me.FitVideoToWindowToolStripMenuItem.CheckOnClick = True
-        Me.FitVideoToWindowToolStripMenuItem.ForeColor = System.Drawing.Color.Black
-        Me.FitVideoToWindowToolStripMenuItem.Name = "FitVideoToWindowToolStripMenuItem"
-        Me.FitVideoToWindowToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F5
-        Me.FitVideoToWindowToolStripMenuItem.Size = New System.Drawing.Size(268, 22)
-        Me.FitVideoToWindowToolStripMenuItem.Text = "Use &Default Video Size"
+        Me.UseDefaultVideoSizeToolStripMenuItem.CheckOnClick = True
+        Me.UseDefaultVideoSizeToolStripMenuItem.ForeColor = System.Drawing.Color.Black
+        Me.UseDefaultVideoSizeToolStripMenuItem.Name = "UseDefaultVideoSizeToolStripMenuItem"
+        Me.UseDefaultVideoSizeToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F5
+        Me.UseDefaultVideoSizeToolStripMenuItem.Size = New System.Drawing.Size(268, 22)
+        Me.UseDefaultVideoSizeToolStripMenuItem.Text = "Use &Default Video Size"
         '
         'FitAniPlayerToVideoToolStripMenuItem
         '
@@ -670,14 +670,14 @@ Partial Class MainForm
         Me.JumpToToolStripMenuItem.Size = New System.Drawing.Size(232, 22)
         Me.JumpToToolStripMenuItem.Text = "Jump To Specific &Time"
         '
-        'EditToolStripMenuItem
+        'OptionsToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UseDefaultUIToolStripMenuItem, Me.UseAeroThemeToolStripMenuItem, Me.ToolStripSeparator10, Me.AlwaysShowTimePreviewToolStripMenuItem, Me.OnTopToolStripMenuItem, Me.SmartPlaylistToolStripMenuItem, Me.ToolStripSeparator7, Me.TurnRepeatOnToolStripMenuItem, Me.DimLightsToolStripMenuItem})
-        Me.EditToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EditToolStripMenuItem.ForeColor = System.Drawing.Color.DeepSkyBlue
-        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
-        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(61, 18)
-        Me.EditToolStripMenuItem.Text = "&Options"
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UseDefaultUIToolStripMenuItem, Me.UseAeroThemeToolStripMenuItem, Me.ToolStripSeparator10, Me.AlwaysShowTimePreviewToolStripMenuItem, Me.OnTopToolStripMenuItem, Me.SmartPlaylistToolStripMenuItem, Me.ToolStripSeparator7, Me.TurnRepeatOnToolStripMenuItem, Me.DimLightsToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OptionsToolStripMenuItem.ForeColor = System.Drawing.Color.DeepSkyBlue
+        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
+        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(61, 18)
+        Me.OptionsToolStripMenuItem.Text = "&Options"
         '
         'UseDefaultUIToolStripMenuItem
         '

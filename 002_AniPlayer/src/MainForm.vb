@@ -3,7 +3,7 @@ Public Class MainForm
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         WMP.settings.volume = VolumeBar.Value
         AddHandler VolumeToolStripMenuItem.DropDown.Closed, AddressOf VolumeToolStripMenuItem_DropDownClosed
-        WMP.stretchToFit = Not FitVideoToWindowToolStripMenuItem.Checked
+        WMP.stretchToFit = Not UseDefaultVideoSizeToolStripMenuItem.Checked
         WMP.uiMode = If(UseDefaultUIToolStripMenuItem.Checked, "full", "none")
         Gears.OSVersionLabel.Text = Environment.OSVersion.Version.ToString()
         UseAeroThemeToolStripMenuItem.Enabled = Environment.OSVersion.Platform = PlatformID.Win32NT AndAlso New Version(Gears.OSVersionLabel.Text).Major >= 6
@@ -337,8 +337,8 @@ Public Class MainForm
         WMP.fullScreen = Not WMP.fullScreen
     End Sub
 
-    Private Sub FitVideoToWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FitVideoToWindowToolStripMenuItem.Click
-        WMP.stretchToFit = Not FitVideoToWindowToolStripMenuItem.Checked
+    Private Sub UseDefaultVideoSizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseDefaultVideoSizeToolStripMenuItem.Click
+        WMP.stretchToFit = Not UseDefaultVideoSizeToolStripMenuItem.Checked
     End Sub
 
     Private Sub FitAniPlayerToVideoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FitAniPlayerToVideoToolStripMenuItem.Click

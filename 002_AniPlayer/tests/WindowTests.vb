@@ -73,7 +73,7 @@ Public Class WindowTests
         Dim Form = NewMainForm()
         Assert.True(Form.WMP.stretchToFit)
         Assert.Equal("none", Form.WMP.uiMode)
-        Form.FitVideoToWindowToolStripMenuItem.PerformClick()
+        Form.UseDefaultVideoSizeToolStripMenuItem.PerformClick()
         Form.UseDefaultUIToolStripMenuItem.PerformClick()
         Assert.False(Form.WMP.stretchToFit)
         Assert.Equal("full", Form.WMP.uiMode)
