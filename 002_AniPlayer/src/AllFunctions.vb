@@ -6,43 +6,43 @@ Public Module AllFunctions
 
     Public Function ConvertHTML(ByVal strNewString As String) As String
         strNewString = Path.GetFileNameWithoutExtension(MainForm.WMP.URL)
-        strNewString = strNewString.ToString.Replace("%20", " ")
-        strNewString = strNewString.ToString.Replace("%21", "!") '!
-        strNewString = strNewString.ToString.Replace("%23", "#") '#
-        strNewString = strNewString.ToString.Replace("%24", "$") '$
-        strNewString = strNewString.ToString.Replace("%25", "%") '%
-        strNewString = strNewString.ToString.Replace("%26", "&") '&
-        strNewString = strNewString.ToString.Replace("%27", "'")
-        strNewString = strNewString.ToString.Replace("%28", "(")
-        strNewString = strNewString.ToString.Replace("%29", ")")
-        strNewString = strNewString.ToString.Replace("%2A", "*")
-        strNewString = strNewString.ToString.Replace("%2B", "+") '+
-        strNewString = strNewString.ToString.Replace("%2C", ",")
-        strNewString = strNewString.ToString.Replace("%2E", ".")
-        strNewString = strNewString.ToString.Replace("%2F", "/")
-        strNewString = strNewString.ToString.Replace("%3A", ":")
-        strNewString = strNewString.ToString.Replace("%3B", ";")
-        strNewString = strNewString.ToString.Replace("%3C", "<")
-        strNewString = strNewString.ToString.Replace("%3D", "=")
-        strNewString = strNewString.ToString.Replace("%3E", ">")
-        strNewString = strNewString.ToString.Replace("%3F", "?")
-        strNewString = strNewString.ToString.Replace("%40", "@")
-        strNewString = strNewString.ToString.Replace("%5B", "[")
-        strNewString = strNewString.ToString.Replace("%5C", "\")
-        strNewString = strNewString.ToString.Replace("%5D", "]")
-        strNewString = strNewString.ToString.Replace("%5E", "^")
-        strNewString = strNewString.ToString.Replace("%5F", "_")
-        strNewString = strNewString.ToString.Replace("%60", "`")
-        strNewString = strNewString.ToString.Replace("%7B", "{")
-        strNewString = strNewString.ToString.Replace("%7C", "|")
-        strNewString = strNewString.ToString.Replace("%7D", "}")
-        strNewString = strNewString.ToString.Replace("%7E", "~")
+        strNewString = strNewString.Replace("%20", " ")
+        strNewString = strNewString.Replace("%21", "!") '!
+        strNewString = strNewString.Replace("%23", "#") '#
+        strNewString = strNewString.Replace("%24", "$") '$
+        strNewString = strNewString.Replace("%25", "%") '%
+        strNewString = strNewString.Replace("%26", "&") '&
+        strNewString = strNewString.Replace("%27", "'")
+        strNewString = strNewString.Replace("%28", "(")
+        strNewString = strNewString.Replace("%29", ")")
+        strNewString = strNewString.Replace("%2A", "*")
+        strNewString = strNewString.Replace("%2B", "+") '+
+        strNewString = strNewString.Replace("%2C", ",")
+        strNewString = strNewString.Replace("%2E", ".")
+        strNewString = strNewString.Replace("%2F", "/")
+        strNewString = strNewString.Replace("%3A", ":")
+        strNewString = strNewString.Replace("%3B", ";")
+        strNewString = strNewString.Replace("%3C", "<")
+        strNewString = strNewString.Replace("%3D", "=")
+        strNewString = strNewString.Replace("%3E", ">")
+        strNewString = strNewString.Replace("%3F", "?")
+        strNewString = strNewString.Replace("%40", "@")
+        strNewString = strNewString.Replace("%5B", "[")
+        strNewString = strNewString.Replace("%5C", "\")
+        strNewString = strNewString.Replace("%5D", "]")
+        strNewString = strNewString.Replace("%5E", "^")
+        strNewString = strNewString.Replace("%5F", "_")
+        strNewString = strNewString.Replace("%60", "`")
+        strNewString = strNewString.Replace("%7B", "{")
+        strNewString = strNewString.Replace("%7C", "|")
+        strNewString = strNewString.Replace("%7D", "}")
+        strNewString = strNewString.Replace("%7E", "~")
         ' Runs after the %5F decode, so an encoded underscore also becomes a space.
-        strNewString = strNewString.ToString.Replace("_", " ")
+        strNewString = strNewString.Replace("_", " ")
         ' Dots become spaces only when the address is an existing file; a web address keeps its
         ' dots.
         If IO.File.Exists(MainForm.WMP.URL) Then
-            strNewString = strNewString.ToString.Replace(".", " ")
+            strNewString = strNewString.Replace(".", " ")
         End If
 
         ' Trims trailing spaces. An empty string ends the loop at once.
