@@ -135,7 +135,7 @@ Public Class MainForm
         Dim Total As Double = WMP.currentMedia.duration
         Duration.Text = FormatTime(Position)
         TotalTimeLabel.Text = "-" & FormatTime(Math.Max(0, Total - Position)) & " / " & FormatTime(Total)
-        If Total > 0 Then SeekBar.Value = CInt(Math.Min(1000, Position / Total * 1000))
+        If Total > 0 Then SeekBar.Value = CInt(Math.Min(SeekBar.Maximum, Position / Total * SeekBar.Maximum))
     End Sub
 
     Private Sub SeekBar_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SeekBar.MouseClick
